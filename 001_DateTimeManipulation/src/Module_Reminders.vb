@@ -1,5 +1,7 @@
 Module Module_Reminders
 
+    Public DateUpdateNeeded As Boolean
+
     Function GetFutureTime(ByRef sTime As Date, ByRef nValue As Object, ByRef pValue As String) As String
 
         Dim nMinute As Object, nHour As Short
