@@ -2,6 +2,8 @@ Public Class FormRemindersTests
 
     <Theory>
     <InlineData("2026-03-31 23:50", 15, "Minutes", "2026-04-01", "00:05")>
+    <InlineData("2026-03-31 22:45", 90, "Minutes", "2026-04-01", "00:15")>
+    <InlineData("2026-01-31 09:00", 1, "Months", "2026-02-28", "09:00")>
     <InlineData("2026-01-30 10:30", 2, "Weeks", "2026-02-13", "10:30")>
     Public Sub Button_ShowsTheDueDateAndTime(start As String, amount As Integer, unit As String, dueDate As String, dueTime As String)
         Using form As New Form_Reminders()

@@ -25,6 +25,8 @@ Public Class ModuleRemindersTests
     <InlineData("2026-01-30", 35, "Days", "2026-03-06")>
     <InlineData("2026-12-30", 5, "Days", "2027-01-04")>
     <InlineData("2026-11-15", 3, "Months", "2027-02-15")>
+    <InlineData("2026-01-31", 25, "Months", "2028-02-29")>
+    <InlineData("2024-02-29", 1, "Years", "2025-02-28")>
     <InlineData("2026-05-01", 2, "Years", "2028-05-01")>
     <InlineData("2026-05-01", 2, "Fortnights", "2026-05-01")>
     Public Sub GetFutureDate_AddsTheUnitAndCarriesIntoLaterMonthsAndYears(start As String, amount As Integer, unit As String, expected As String)

@@ -15,8 +15,8 @@ Module Module_Reminders
             Case "Minutes"
                 nMinute = nMinute + nValue
                 If nMinute > 59 Then
-                    nHour = nHour + 1
-                    nMinute = nMinute - 60
+                    nHour = nHour + nMinute \ 60
+                    nMinute = nMinute Mod 60
                     If nHour > 23 Then
                         DateUpdateNeeded = True
                         nHour = nHour - 24
@@ -83,13 +83,15 @@ Module Module_Reminders
 
             Case "Months"
                 nMonth = nMonth + nValue
-                If nMonth > 12 Then
+                Do While nMonth > 12
                     nMonth = nMonth - 12
                     nYear = nYear + 1
-                End If
+                Loop
+                If nDay > DaysInMonth(nMonth, nYear) Then nDay = DaysInMonth(nMonth, nYear)
 
             Case "Years"
                 nYear = nYear + nValue
+                If nDay > DaysInMonth(nMonth, nYear) Then nDay = DaysInMonth(nMonth, nYear)
 
         End Select
 
